@@ -112,10 +112,10 @@ Public Class frmCheck
         Next
 
         ReDim hexParts(1)
-        ' The low byte comes first, then the high byte. Hex adds no leading zero, so a byte below
-        ' 10H gives only one digit.
-        hexParts(0) = Hex(cry_r)
-        hexParts(1) = Hex(cry_l)
+        ' The low byte comes first, then the high byte, each as two hex digits (a byte below 10H
+        ' gets a leading zero).
+        hexParts(0) = Hex(cry_r).PadLeft(2, "0")
+        hexParts(1) = Hex(cry_l).PadLeft(2, "0")
 
         CalCRC16Fast = hexParts(0) + hexParts(1)
 
@@ -155,8 +155,8 @@ Public Class frmCheck
     Public Function CalArrayAddBCC(ByVal orgData() As Integer, ByVal no As Integer) As String   ''字数组的BCC和
         Dim i, counter As Integer
         Dim s As String
-        ' The loop starts at index 1, so orgData(0) is not part of the sum.
-        For i = 1 To no - 1
+        ' Every item from orgData(0) is part of the sum.
+        For i = 0 To no - 1
             counter += orgData(i)
         Next
 
@@ -365,11 +365,11 @@ Public Class frmCheck
 
             Dim i As Integer = tmpresultDB
             tmpresultChar = ""
-            ' A value of 0 never enters the loop and returns an empty string.
-            While i > 0
+            ' The loop runs at least once, so a value of 0 gives "0".
+            Do
                 tmpresultChar = i Mod 2 & tmpresultChar
                 i = i \ 2
-            End While
+            Loop While i > 0
 
             Return tmpresultChar
         Catch ex As Exception

@@ -18,11 +18,10 @@ Public Class FrmCheckTests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    Private Function Calculate(ByVal command As String) As Control
+    Private Sub Calculate(ByVal command As String)
         Find("txtOrg").Text = command
         CType(Find("btnCal"), Button).PerformClick()
-        Return Find("txtCRC")
-    End Function
+    End Sub
 
     Private Function Convert(ByVal data As String, ByVal inGrad As Integer, ByVal outGrad As Integer) As String
         CType(Find("cboInGrad"), ComboBox).SelectedIndex = inGrad
@@ -33,11 +32,13 @@ Public Class FrmCheckTests
 
     <Fact>
     Public Sub CalculatesCheckCodes()
-        Assert.Equal("8622", Calculate("010601001770").Text)
+        Calculate("010601001770")
+        Assert.Equal("8622", Find("txtCRC").Text)
         Assert.Equal("8F", Find("txtAddBCC").Text)
         Assert.Equal("61", Find("txtXorBCC").Text)
         Assert.Equal("71", Find("txtLRC").Text)
-        Assert.Equal("840A", Calculate("010300000001").Text)
+        Calculate("010300000001")
+        Assert.Equal("840A", Find("txtCRC").Text)
     End Sub
 
     <Fact>

@@ -78,8 +78,9 @@ Public Class FrmCheckTests
                         onKeyPress.Invoke(Find("txtInData"), New Object() {e})
                         Return e
                     End Function
-        Assert.Equal("A"c, press("a"c).KeyChar)
-        Assert.False(press("a"c).Handled)
+        Dim lower = press("a"c)
+        Assert.Equal("A"c, lower.KeyChar)
+        Assert.False(lower.Handled)
         Assert.True(press("g"c).Handled)
         Assert.True(press("-"c).Handled)
         Assert.False(press(ChrW(8)).Handled)

@@ -28,13 +28,11 @@ Public Class frmCheck
     '指令转换
     '输入时，仅能输入十六进制字符及退格
     Private Sub txtInData_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtInData.KeyPress
-        ' Chr(97) to Chr(102) are a to f. Subtracting 32 turns them into A to F, so later checks
-        ' only compare against uppercase letters.
-        If e.KeyChar >= Chr(97) And e.KeyChar <= Chr(102) Then
+        ' Subtracting 32 turns a to f into A to F, so later checks only compare against uppercase letters.
+        If e.KeyChar >= "a" And e.KeyChar <= "f" Then
             e.KeyChar = Chr(Asc(e.KeyChar) - 32)
         End If
-        ' Code 8 is backspace.
-        If Char.IsDigit(e.KeyChar) Or (e.KeyChar >= "A" And e.KeyChar <= "F") Or Asc(e.KeyChar) = 8 Then
+        If Char.IsDigit(e.KeyChar) Or (e.KeyChar >= "A" And e.KeyChar <= "F") Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

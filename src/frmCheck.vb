@@ -77,8 +77,8 @@ Public Class frmCheck
         '0xA0  1010  1000    0000
         '0x01  0000  0000    0001 
 
-        code_l = 1
-        code_r = 160
+        code_l = 160
+        code_r = 1
 
         For j = 0 To k - 1
 
@@ -99,11 +99,11 @@ Public Class frmCheck
 
                 End If
 
-                ' When the bit shifted out was 1, XOR with the polynomial A001H: code_l (01H) goes
-                ' into the low byte and code_r (A0H) into the high byte.
+                ' When the bit shifted out was 1, XOR with the polynomial A001H: code_r (01H) goes
+                ' into the low byte and code_l (A0H) into the high byte.
                 If (save_r And 1) = 1 Then
-                    cry_r = cry_r Xor code_l
-                    cry_l = cry_l Xor code_r
+                    cry_r = cry_r Xor code_r
+                    cry_l = cry_l Xor code_l
                 End If
             Next
 

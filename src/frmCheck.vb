@@ -61,7 +61,6 @@ Public Class frmCheck
         Dim i, j, k As Integer
         i = Len(str)
         k = 0
-        Dim hexParts() As String
         Dim save_l, save_r As Byte
 
         ' Two hex characters make one byte. An odd last character is read alone as one nibble.
@@ -109,50 +108,39 @@ Public Class frmCheck
 
         Next
 
-        ReDim hexParts(1)
         ' The low byte comes first, then the high byte, each as two hex digits (a byte below 10H
         ' gets a leading zero).
-        hexParts(0) = Hex(cry_r).PadLeft(2, "0")
-        hexParts(1) = Hex(cry_l).PadLeft(2, "0")
-
-        CalCRC16Fast = hexParts(0) + hexParts(1)
+        CalCRC16Fast = Hex(cry_r).PadLeft(2, "0") + Hex(cry_l).PadLeft(2, "0")
 
     End Function
 
     Public Function CalStringAddBCC(ByVal str As String) As String    '字符串的BCC--用于命令字符串，所以得加个字
-        Dim i, j, counter As Integer
-        Dim s As String
-        i = Len(str)
+        Dim j, counter As Integer
         counter = 0
-        For j = 1 To i Step 2
+        For j = 1 To Len(str) Step 2
             ' For 010601001770: 01+06+01+00+17+70 = 143 = 8FH.
             counter = counter + Val("&H" + Mid(str, j, 2))
         Next
         If counter > 255 Then
             counter = counter Mod 256
         End If
-        s = Hex(counter)
-        CalStringAddBCC = s
+        CalStringAddBCC = Hex(counter)
     End Function
 
     Public Function CalStringXorBCC(ByVal str As String) As String
-        Dim i, j, counter As Integer
-        Dim s As String
-        i = Len(str)
-        For j = 1 To i Step 2
+        Dim j, counter As Integer
+        For j = 1 To Len(str) Step 2
             ' For 010601001770: 01 xor 06 xor 01 xor 00 xor 17 xor 70 = 61H.
             counter = counter Xor Val("&H" + Mid(str, j, 2))
         Next
         If counter > 255 Then
             counter = counter Mod 256
         End If
-        s = Hex(counter)
-        CalStringXorBCC = s
+        CalStringXorBCC = Hex(counter)
     End Function
 
     Public Function CalArrayAddBCC(ByVal orgData() As Integer, ByVal no As Integer) As String   ''字数组的BCC和
         Dim i, counter As Integer
-        Dim s As String
         ' Every item from orgData(0) is part of the sum.
         For i = 0 To no - 1
             counter += orgData(i)
@@ -163,8 +151,7 @@ Public Class frmCheck
             counter = counter Mod 256
         End If
 
-        s = Hex(counter)
-        CalArrayAddBCC = s
+        CalArrayAddBCC = Hex(counter)
     End Function
 
     Public Function CalLRC(ByVal str As String) As String
@@ -356,11 +343,8 @@ Public Class frmCheck
 
     '十进制转换为二进制的函数
     Public Function DecToBin(ByVal tmpresultDB As Integer) As String
-        Dim tmplen As Integer
         Dim tmpresultChar As String
         Try
-            tmplen = Len(Trim(tmpresultDB))
-
             Dim i As Integer = tmpresultDB
             tmpresultChar = ""
             ' The loop runs at least once, so a value of 0 gives "0".
